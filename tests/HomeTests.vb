@@ -131,6 +131,7 @@ Public Class HomeTests
 
     <Fact>
     Public Sub ShopSellsEachBotOnceForItsPrice()
+        Game.Timer1.Stop() ' else a bought bot may pay while a message box is open
         Game.TabControl1.SelectedTab = Game.TabPage2
         Dim shop = {(Game.Button13, Game.Label4, 500, Function() Variaveis.BotSacolas),
                     (Game.Button19, Game.Label5, 1000, Function() Variaveis.BotCyberFurto),
