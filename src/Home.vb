@@ -15,8 +15,9 @@ Public Class Home
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Payout is checked before the increment. The first payout comes on the 5th click, and
         ' after that one comes every 4th click, because the bar resets to 0 and then takes this
-        ' same click's +1. The check needs exactly 4, so it relies on the bar's Maximum of 5.
-        If ProgressBar1.Value = 4 Then
+        ' same click's +1. Timer1 fills the bar to its Maximum of 5 while a bot is owned, so
+        ' the check takes 4 or more.
+        If ProgressBar1.Value >= 4 Then
             Dinheiro = Dinheiro + 10
             Experiencia = Experiencia + 1
             ProgressBar1.Value = 0
@@ -219,8 +220,8 @@ Public Class Home
             MsgBox("FIM")
             MsgBox("Obrigado por jogar!")
         End If
-        ' Stop is reached whether the player answered Yes or No.
-        Stop
+        ' The game ends whether the player answered Yes or No.
+        Me.Close()
 
     End Sub
 

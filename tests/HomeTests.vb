@@ -192,20 +192,23 @@ Public Class HomeTests
     End Sub
 
     <Fact>
-    Public Sub NasaRunsTheEndingOnlyOnYesAndTheGameGoesOn()
+    Public Sub NasaRunsTheEndingOnlyOnYesAndEndsTheGameEitherWay()
         UnlockAll()
+        Dim closes = 0
+        AddHandler Game.FormClosing, Sub(sender As Object, e As FormClosingEventArgs)
+                                         closes += 1
+                                         e.Cancel = True ' keeps the form for the next answer
+                                     End Sub
         Answers.Answer = DialogResult.No
         Click(Game.Button11, 1)
         Assert.Equal({"Você quer mesmo continuar a fazer isso?"}, Answers.Texts)
+        Assert.Equal(1, closes)
 
         Answers.Texts.Clear()
         Answers.Answer = DialogResult.Yes
         Click(Game.Button11, 1)
         Assert.Equal(8, Answers.Texts.Count)
         Assert.Equal("Obrigado por jogar!", Answers.Texts(7))
-
-        Assert.True(Game.Visible AndAlso Game.Button11.Visible)
-        Click(Game.Button1, 5)
-        Assert.Equal(20, Variaveis.Dinheiro)
+        Assert.Equal(2, closes)
     End Sub
 End Class
