@@ -1,6 +1,6 @@
 Public Class Home
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Home_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         MsgBox("Jogo feito pelo João Exemplo, meu Instagram é @jogador_exemplo")
         MsgBox("Seja bem-vindo(a) jogador! Nesse game o seu objetivo é hackear a NASA.")
         MsgBox("Em fim, boa sorte!")
