@@ -207,9 +207,7 @@ Public Class Home
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
 
         ' The ending runs only on Yes.
-        Dim p As MsgBoxResult
-        p = MsgBox("Você quer mesmo continuar a fazer isso?", vbYesNo)
-        If p = vbYes Then
+        If MsgBox("Você quer mesmo continuar a fazer isso?", vbYesNo) = vbYes Then
 
 
             MsgBox("Você consegue quebrar 1 dos 602 firewalls e, depois de 192 horas de trabalho contínuo consegue quebrar todos os firewalls!")
